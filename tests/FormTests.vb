@@ -17,6 +17,14 @@ Public Class FormTests
         form.btnAddPoint.PerformClick()
     End Sub
 
+    ' The points of the code's own comment, added and calculated as a user would.
+    Private Shared Function EquationOfOneTwoAndThreeSix(form As frmLinearRegressions) As String
+        AddPoint(form, "1", "2")
+        AddPoint(form, "3", "6")
+        form.btnCalculate.PerformClick()
+        Return form.lblEquation.Text
+    End Function
+
     Private Class StartedApplication
         Inherits Global.Linear_Regressions.My.MyApplication
 
@@ -49,10 +57,7 @@ Public Class FormTests
     <Fact>
     Public Sub CalculateShowsTheEquation()
         Using form = ShownForm()
-            AddPoint(form, "1", "2")
-            AddPoint(form, "3", "6")
-            form.btnCalculate.PerformClick()
-            Assert.Equal("y = 2x + 2", form.lblEquation.Text)
+            Assert.Equal("y = 2x + 2", EquationOfOneTwoAndThreeSix(form))
         End Using
     End Sub
 
@@ -67,10 +72,7 @@ Public Class FormTests
             Assert.Equal("", form.txtX.Text)
             Assert.Equal("", form.lblEquation.Text)
             Assert.False(form.btnCalculate.Enabled)
-            AddPoint(form, "1", "2")
-            AddPoint(form, "3", "6")
-            form.btnCalculate.PerformClick()
-            Assert.Equal("y = 2x + 2", form.lblEquation.Text)
+            Assert.Equal("y = 2x + 2", EquationOfOneTwoAndThreeSix(form))
         End Using
     End Sub
 
