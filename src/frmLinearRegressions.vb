@@ -16,17 +16,26 @@ Public Class frmLinearRegressions
     ' values to hold the sum of all the x and y values
     Dim xValuesSum As Double
     Dim yValuesSum As Double
+    ' and of the squared x values and the x*y products, for the least-squares slope
+    Dim xSquaredValuesSum As Double
+    Dim xyValuesSum As Double
 
     ' adding the new points to the arrays, points listbox and increasing the value of totalPoints by 1
     Private Sub btnAddPoint_Click(sender As Object, e As EventArgs) Handles btnAddPoint.Click
+
+        ' The text is converted to Double implicitly; empty or non-numeric input throws here,
+        ' before any total is changed.
+        Dim x As Double = txtX.Text
+        Dim y As Double = txtY.Text
 
         ' adding 1 to total points
         totalPoints += 1
 
         ' adding the values to the sumValues
-        xValuesSum += txtX.Text
-        ' The text is converted to Double implicitly; empty or non-numeric input throws here.
-        yValuesSum += txtY.Text
+        xValuesSum += x
+        yValuesSum += y
+        xSquaredValuesSum += x * x
+        xyValuesSum += x * y
 
         ' adding the values to the arrays
         xValues(totalPoints - 1) = txtX.Text
@@ -57,12 +66,13 @@ Public Class frmLinearRegressions
         ' Variables for XAvg and YAvg
         Dim xValuesAvg As Double = xValuesSum / totalPoints
         ' Calculate is enabled only after a point is added, so totalPoints is at least 1. Points
-        ' (1,2) and (3,6) give averages 2 and 4, shown as "y = 2x + 2".
+        ' (1,2) and (3,6) give averages 2 and 4 and the least-squares line "y = 2x + 0".
         Dim yValuesAvg As Double = yValuesSum / totalPoints
+        Dim slope As Double = (xyValuesSum - totalPoints * xValuesAvg * yValuesAvg) / (xSquaredValuesSum - totalPoints * xValuesAvg * xValuesAvg)
 
 
         ' Show the Linear Equation
-        lblEquation.Text = "y = " & yValuesAvg / xValuesAvg & "x + " & yValuesAvg - xValuesAvg
+        lblEquation.Text = "y = " & slope & "x + " & yValuesAvg - slope * xValuesAvg
 
     End Sub
 
@@ -72,6 +82,8 @@ Public Class frmLinearRegressions
         lstPoints.Items.Clear()
         xValuesSum = 0
         yValuesSum = 0
+        xSquaredValuesSum = 0
+        xyValuesSum = 0
         totalPoints = 0
         ReDim xValues(0 To 0)
         ReDim yValues(0 To 0)

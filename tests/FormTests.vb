@@ -57,7 +57,7 @@ Public Class FormTests
     <Fact>
     Public Sub CalculateShowsTheEquation()
         Using form = ShownForm()
-            Assert.Equal("y = 2x + 2", EquationOfOneTwoAndThreeSix(form))
+            Assert.Equal("y = 2x + 0", EquationOfOneTwoAndThreeSix(form))
         End Using
     End Sub
 
@@ -72,15 +72,17 @@ Public Class FormTests
             Assert.Equal("", form.txtX.Text)
             Assert.Equal("", form.lblEquation.Text)
             Assert.False(form.btnCalculate.Enabled)
-            Assert.Equal("y = 2x + 2", EquationOfOneTwoAndThreeSix(form))
+            Assert.Equal("y = 2x + 0", EquationOfOneTwoAndThreeSix(form))
         End Using
     End Sub
 
     <Fact>
-    Public Sub AddPointWithAnEmptyXThrows()
+    Public Sub AddPointWithAnEmptyXOrYThrowsAndCountsNothing()
         Using form = ShownForm()
             form.txtY.Text = "2"
             Assert.Throws(Of InvalidCastException)(Sub() form.btnAddPoint.PerformClick())
+            Assert.Throws(Of InvalidCastException)(Sub() AddPoint(form, "4", ""))
+            Assert.Equal("y = 2x + 0", EquationOfOneTwoAndThreeSix(form))
         End Using
     End Sub
 
