@@ -38,8 +38,8 @@ Public Class frmLinearRegressions
         xyValuesSum += x * y
 
         ' adding the values to the arrays
-        xValues(totalPoints - 1) = txtX.Text
-        yValues(totalPoints - 1) = txtY.Text
+        xValues(totalPoints - 1) = x
+        yValues(totalPoints - 1) = y
 
         ' adding the point to the listbox
         lstPoints.Items.Add("(" & xValues(totalPoints - 1) & "," & yValues(totalPoints - 1) & ")")
