@@ -7,10 +7,8 @@ Public Class frmLinearRegressions
     Dim totalPoints As Integer
 
     ' Dynamic arrays to hold the points
+    ' Each array starts with one slot so the first point fits at index 0.
     Dim xValues(0 To 0) As Double
-    ''' <summary>
-    ''' Each array starts with one slot so the first point fits at index 0.
-    ''' </summary>
     Dim yValues(0 To 0) As Double
 
     ' values to hold the sum of all the x and y values
@@ -63,10 +61,10 @@ Public Class frmLinearRegressions
     ' calculating the linear equation
     Private Sub btnCalculate_Click(sender As Object, e As EventArgs) Handles btnCalculate.Click
 
-        ' Variables for XAvg and YAvg
-        Dim xValuesAvg As Double = xValuesSum / totalPoints
         ' Calculate is enabled only after a point is added, so totalPoints is at least 1. Points
         ' (1,2) and (3,6) give averages 2 and 4 and the least-squares line "y = 2x + 0".
+        ' Variables for XAvg and YAvg
+        Dim xValuesAvg As Double = xValuesSum / totalPoints
         Dim yValuesAvg As Double = yValuesSum / totalPoints
         Dim slope As Double = (xyValuesSum - totalPoints * xValuesAvg * yValuesAvg) / (xSquaredValuesSum - totalPoints * xValuesAvg * xValuesAvg)
 
